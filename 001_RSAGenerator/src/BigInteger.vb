@@ -1,0 +1,50 @@
+''' <summary>
+''' An unsigned whole number read from and written to big-endian bytes, as RSAParameters holds them
+''' </summary>
+Public Class BigInteger
+    Private ReadOnly oValue As System.Numerics.BigInteger
+
+    ''' <summary>
+    ''' Reads an unsigned big-endian number
+    ''' </summary>
+    ''' <param name="bBytes">Most significant byte first</param>
+    Public Sub New(bBytes() As Byte)
+        ' System.Numerics wants little-endian with a trailing zero byte to stay positive
+        Dim bLittleEndian(bBytes.Length) As Byte
+        For iIndex As Integer = 0 To bBytes.Length - 1
+            bLittleEndian(iIndex) = bBytes(bBytes.Length - 1 - iIndex)
+        Next
+        oValue = New System.Numerics.BigInteger(bLittleEndian)
+    End Sub
+
+    Private Sub New(oNumber As System.Numerics.BigInteger)
+        oValue = oNumber
+    End Sub
+
+    ''' <summary>
+    ''' Raises this number to a power modulo another number
+    ''' </summary>
+    ''' <param name="oExponent">The power</param>
+    ''' <param name="oModulus">The modulus</param>
+    ''' <returns>(this ^ exponent) mod modulus</returns>
+    Public Function modPow(oExponent As BigInteger, oModulus As BigInteger) As BigInteger
+        Return New BigInteger(System.Numerics.BigInteger.ModPow(oValue, oExponent.oValue, oModulus.oValue))
+    End Function
+
+    ''' <summary>
+    ''' Writes this number as unsigned big-endian bytes
+    ''' </summary>
+    ''' <returns>Most significant byte first, without leading zero bytes</returns>
+    Public Function getBytes() As Byte()
+        Dim bBytes() As Byte = oValue.ToByteArray()
+        Dim iLength As Integer = bBytes.Length
+        While iLength > 0 AndAlso bBytes(iLength - 1) = 0
+            iLength -= 1
+        End While
+        Dim bBigEndian(iLength - 1) As Byte
+        For iIndex As Integer = 0 To iLength - 1
+            bBigEndian(iIndex) = bBytes(iLength - 1 - iIndex)
+        Next
+        Return bBigEndian
+    End Function
+End Class
