@@ -5,7 +5,7 @@ Namespace App.Ui
 ''' arguments.
 ''' </summary>
 Friend Class ValueHolder(Of T0, T1, T2, T3)
-    Inherits TripleBase(Of T0, T1, T2)
+    Inherits System.Tuple(Of T0, T1, T2)
     Friend Sub New(ByVal item1 As T0, ByVal item2 As T1, ByVal item3 As T2, ByVal item4 As T3)
         MyBase.New(item1, item2, item3)
         SetValue(item4)
@@ -26,7 +26,7 @@ End Class
 ''' Same pattern over the five-value base; the sixth argument is stored here.
 ''' </summary>
 Friend Class WideValueHolder(Of T0, T1, T2, T3, T4, T5)
-    Inherits QuintBase(Of T0, T1, T2, T3, T4)
+    Inherits System.Tuple(Of T0, T1, T2, T3, T4)
     Friend Sub New(ByVal item1 As T0, ByVal item2 As T1, ByVal item3 As T2, ByVal item4 As T3, ByVal item5 As T4, ByVal item6 As T5)
         MyBase.New(item1, item2, item3, item4, item5)
         SetValue(item6)
