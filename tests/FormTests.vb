@@ -1,0 +1,47 @@
+Imports RSAGenerator
+
+''' <summary>
+''' The window's jobs through Form1 as the program opens it, and ClassRSA's error paths.
+''' </summary>
+Public Class FormTests
+    Private Shared Function ShowForm() As Form1
+        Dim oForm As New Form1()
+        oForm.Show()
+        oForm.NumericUpDown_KeySize.Value = 512
+        oForm.Button_GenerateKeys.PerformClick()
+        Return oForm
+    End Function
+
+    <Fact>
+    Public Sub GenerateKeysFillsBothKeyBoxes()
+        Using oForm As Form1 = ShowForm()
+            Assert.StartsWith("<RSAKeyValue>", oForm.TextBox_PublicKey.Text)
+            Assert.DoesNotContain("<D>", oForm.TextBox_PublicKey.Text)
+            Assert.StartsWith("<RSAKeyValue>", oForm.TextBox_PrivateKey.Text)
+            Assert.Contains("<D>", oForm.TextBox_PrivateKey.Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EncryptThenDecryptWithTheOtherKeyGivesTheTextBack()
+        Using oForm As Form1 = ShowForm()
+            oForm.TextBox_Text.Text = "Hello, Security"
+            For Each bEncryptWithPrivate As Boolean In {False, True}
+                oForm.TextBox_Decrypted.Text = ""
+                oForm.CheckBox_UsePrivateKey.Checked = bEncryptWithPrivate
+                oForm.Button_Encrypt.PerformClick()
+                oForm.CheckBox_UsePrivateKey.Checked = Not bEncryptWithPrivate
+                oForm.Button_Decrypt.PerformClick()
+                Assert.NotEqual("", oForm.TextBox_Encrypted.Text)
+                Assert.Equal("Hello, Security", oForm.TextBox_Decrypted.Text)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EmptyOrMalformedKeyAndRefusedKeySizeThrow()
+        Assert.ThrowsAny(Of Exception)(Function() Form1.ClassRSA.Encrypt("Test", ""))
+        Assert.ThrowsAny(Of Exception)(Function() Form1.ClassRSA.Decrypt("AQID", "<RSAKeyValue><Modulus>"))
+        Assert.ThrowsAny(Of Exception)(Sub() Form1.ClassRSA.GenerateKeys("", "", 513))
+    End Sub
+End Class
