@@ -1,5 +1,3 @@
-Imports RSAGenerator
-
 ''' <summary>
 ''' The window's jobs through Form1 as the program opens it, and ClassRSA's error paths.
 ''' </summary>

@@ -11,9 +11,8 @@ Public Class BigInteger
     Public Sub New(bBytes() As Byte)
         ' System.Numerics wants little-endian with a trailing zero byte to stay positive
         Dim bLittleEndian(bBytes.Length) As Byte
-        For iIndex As Integer = 0 To bBytes.Length - 1
-            bLittleEndian(iIndex) = bBytes(bBytes.Length - 1 - iIndex)
-        Next
+        Array.Copy(bBytes, bLittleEndian, bBytes.Length)
+        Array.Reverse(bLittleEndian, 0, bBytes.Length)
         oValue = New System.Numerics.BigInteger(bLittleEndian)
     End Sub
 
@@ -41,10 +40,8 @@ Public Class BigInteger
         While iLength > 0 AndAlso bBytes(iLength - 1) = 0
             iLength -= 1
         End While
-        Dim bBigEndian(iLength - 1) As Byte
-        For iIndex As Integer = 0 To iLength - 1
-            bBigEndian(iIndex) = bBytes(iLength - 1 - iIndex)
-        Next
-        Return bBigEndian
+        Array.Resize(bBytes, iLength)
+        Array.Reverse(bBytes)
+        Return bBytes
     End Function
 End Class
