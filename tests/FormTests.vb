@@ -37,9 +37,14 @@ Public Class FormTests
     End Sub
 
     <Fact>
-    Public Sub EmptyOrMalformedKeyAndRefusedKeySizeThrow()
+    Public Sub EmptyOrMalformedKeyRefusedKeySizeAndTooLongTextThrow()
         Assert.ThrowsAny(Of Exception)(Function() Form1.ClassRSA.Encrypt("Test", ""))
         Assert.ThrowsAny(Of Exception)(Function() Form1.ClassRSA.Decrypt("AQID", "<RSAKeyValue><Modulus>"))
         Assert.ThrowsAny(Of Exception)(Sub() Form1.ClassRSA.GenerateKeys("", "", 513))
+        ' A 512-bit key takes a 64-byte text smaller than its modulus, but not a 65-byte one
+        Dim sPrivateKeyXML As String = "", sPublicKeyXML As String = ""
+        Form1.ClassRSA.GenerateKeys(sPrivateKeyXML, sPublicKeyXML, 512)
+        Assert.Equal(New String("x"c, 64), Form1.ClassRSA.Decrypt(Form1.ClassRSA.Encrypt(New String("x"c, 64), sPublicKeyXML), sPrivateKeyXML))
+        Assert.ThrowsAny(Of Exception)(Function() Form1.ClassRSA.Encrypt(New String("x"c, 65), sPublicKeyXML))
     End Sub
 End Class

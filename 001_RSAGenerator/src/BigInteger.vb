@@ -31,6 +31,15 @@ Public Class BigInteger
     End Function
 
     ''' <summary>
+    ''' Compares this number with another
+    ''' </summary>
+    ''' <param name="oOther">The other number</param>
+    ''' <returns>Less than zero, zero or more than zero when this number is smaller, equal or larger</returns>
+    Public Function compareTo(oOther As BigInteger) As Integer
+        Return oValue.CompareTo(oOther.oValue)
+    End Function
+
+    ''' <summary>
     ''' Writes this number as unsigned big-endian bytes
     ''' </summary>
     ''' <returns>Most significant byte first, without leading zero bytes</returns>

@@ -110,6 +110,11 @@ Public Class Form1
 
                     Dim bEncryptedText() As Byte
 
+                    ' RSA gives back only a value smaller than the modulus
+                    If New BigInteger(bEncryptText).compareTo(New BigInteger(oRSA.ExportParameters(False).Modulus)) >= 0 Then
+                        Throw New CryptographicException("The text is too long for this key size")
+                    End If
+
                     If oRSA.PublicOnly Then
                         ' Encrypt the array of bytes with RSA
                         With oRSA.ExportParameters(False)
