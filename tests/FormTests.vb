@@ -5,7 +5,6 @@ Public Class FormTests
     Private Shared Function ShowForm() As Form1
         Dim oForm As New Form1()
         oForm.Show()
-        oForm.NumericUpDown_KeySize.Value = 512
         oForm.Button_GenerateKeys.PerformClick()
         Return oForm
     End Function
@@ -17,6 +16,8 @@ Public Class FormTests
             Assert.DoesNotContain("<D>", oForm.TextBox_PublicKey.Text)
             Assert.StartsWith("<RSAKeyValue>", oForm.TextBox_PrivateKey.Text)
             Assert.Contains("<D>", oForm.TextBox_PrivateKey.Text)
+            ' The window's own key size gives the recommended 2048-bit modulus
+            Assert.Equal(256, Convert.FromBase64String(Regex.Match(oForm.TextBox_PublicKey.Text, "<Modulus>(.*)</Modulus>").Groups(1).Value).Length)
         End Using
     End Sub
 

@@ -174,7 +174,7 @@ Partial Class Form1
         Me.NumericUpDown_KeySize.Name = "NumericUpDown_KeySize"
         Me.NumericUpDown_KeySize.Size = New System.Drawing.Size(102, 20)
         Me.NumericUpDown_KeySize.TabIndex = 13
-        Me.NumericUpDown_KeySize.Value = New Decimal(New Integer() {512, 0, 0, 0})
+        Me.NumericUpDown_KeySize.Value = New Decimal(New Integer() {2048, 0, 0, 0})
         '
         'Label6
         '
