@@ -11,7 +11,7 @@ End Sub
 
 Friend Function Matches(ByVal parts() As String) As Boolean
     ' Needs a non-empty parts array; only parts(0) is compared.
-    Return ControlHelper.CompareFlagged(False, Me.Text, parts(0)) = 0
+    Return Me.Text = parts(0)
 End Function
 End Class
 End Namespace

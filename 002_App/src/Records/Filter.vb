@@ -9,7 +9,7 @@ End Sub
 
 Friend Function Validate(ByVal parts() As String) As Boolean
     ' Needs a non-empty parts array; only parts(0) is compared with Key.
-    Return ControlHelper.CompareKey(Me.Key, parts(0), False) = 0
+    Return Me.Key = parts(0)
 End Function
 End Class
 End Namespace

@@ -11,7 +11,7 @@ End Sub
 
 Friend Function MatchesPattern(ByVal parts() As String) As Boolean
     ' Match must be set and parts non-empty; parts(0) is compared with one group of Match.
-    Return ControlHelper.CompareMatch(parts(0), ControlHelper.AsText(ControlHelper.GroupItem(ControlHelper.GroupsOf(Me.Match), ValueProvider.Obtain(Of String)(1775689246))), False) = 0
+    Return parts(0) = Me.Match.Groups(ValueProvider.Obtain(Of String)(1775689246)).Value
 End Function
 End Class
 End Namespace

@@ -11,7 +11,7 @@ End Sub
 
 Friend Function ExceedsLimit(ByVal parts() As String) As Boolean
     ' Needs four or more tokens; a value equal to Limit returns False.
-    Return ControlHelper.ParseInteger(parts(3)) > Me.Limit
+    Return CInt(parts(3)) > Me.Limit
 End Function
 End Class
 End Namespace

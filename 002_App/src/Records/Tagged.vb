@@ -9,7 +9,7 @@ End Sub
 
 Friend Function Check(ByVal parts() As String) As Boolean
     ' Needs at least three tokens; only parts(2) is compared with Label.
-    Return ControlHelper.CompareLabel(Me.Label, parts(2), False) = 0
+    Return Me.Label = parts(2)
 End Function
 End Class
 End Namespace
